@@ -1,0 +1,61 @@
+Public Class Form1
+    ''' <summary>
+    ''' 20 rows of ID, name and grade; i is the next free row.
+    ''' </summary>
+    Dim student(19, 2) As String
+    Dim i As Integer = 0
+
+    Private Sub button1_Click(sender As System.Object, e As System.EventArgs) Handles button1.Click
+        Dim j As Integer = 0
+        student(i, j) = textBox2.Text
+        j += 1
+
+        student(i, j) = textBox1.Text
+        j += 1
+
+        student(i, j) = textBox3.Text
+        i += 1
+
+        MessageBox.Show("student added")
+        textBox1.Text = ""
+        textBox2.Text = ""
+        textBox3.Text = ""
+    End Sub
+
+    Private Sub button2_Click(sender As System.Object, e As System.EventArgs) Handles button2.Click
+        Dim num As Integer = 0
+        Do While num <> 20
+            ' There is no early exit, so with duplicate IDs the last match is shown.
+            If student(num, 0) = tbsearch.Text Then
+                lbnames.Text = student(num, 1)
+                lbmoadels.Text = student(num, 2)
+            End If
+            num += 1
+        Loop
+
+    End Sub
+    Private Sub button3_Click(sender As System.Object, e As System.EventArgs) Handles button3.Click
+        Dim avg As Integer
+        Dim sum As Integer = 0
+        Dim num As Integer
+        num = 0
+        Dim j As Integer = 0
+        Do While j <> 20
+            ' Rows never added stay Nothing and are skipped; Integer.Parse throws on a non-integer
+            ' grade.
+            If student(j, 2) IsNot Nothing Then
+                num += 1
+                sum += Integer.Parse(student(j, 2))
+            End If
+            j += 1
+        Loop
+        If num > 0 Then
+            ' Division gives a Double, which is rounded half to even on assignment: 5/2 shows 2,
+            ' 7/2 shows 4.
+            avg = sum / num
+        End If
+        lbmiyangin.Text = avg.ToString
+    End Sub
+
+
+End Class
