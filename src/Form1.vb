@@ -7,6 +7,10 @@ Public Class Form1
 
     Private Sub button1_Click(sender As System.Object, e As System.EventArgs) Handles button1.Click
         Dim j As Integer = 0
+        If i = 20 Then
+            MessageBox.Show("the list is full")
+            Return
+        End If
         student(i, j) = textBox2.Text
         j += 1
 

@@ -61,11 +61,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AddClearsTheFieldsAndStoresTheStudent()
+    Public Sub AddClearsTheFieldsAndStoresTheStudentUntilTwentyAreStored()
         Using form = Open()
             Assert.True(Add(form, "Ali", "1001", "17"))
             Assert.Equal("", form.Controls("textBox1").Text & form.Controls("textBox2").Text & form.Controls("textBox3").Text)
             Assert.Equal("Ali/17", Search(form, "1001"))
+            For n = 2 To 20
+                Add(form, "S" & n, "20" & n, "15")
+            Next
+            ' The twenty-first is refused with a message box and stays in the fields.
+            Assert.True(Add(form, "Extra", "3000", "15"))
+            Assert.Equal("Extra", form.Controls("textBox1").Text)
+            Assert.Equal("S20/15", Search(form, "2020"))
         End Using
     End Sub
 
