@@ -40,16 +40,16 @@ Public Class Form1
     End Sub
     Private Sub button3_Click(sender As System.Object, e As System.EventArgs) Handles button3.Click
         Dim avg As Integer
-        Dim sum As Integer = 0
+        Dim sum As Double = 0
         Dim num As Integer
         num = 0
         Dim j As Integer = 0
         Do While j <> 20
-            ' Rows never added stay Nothing and are skipped; Integer.Parse throws on a non-integer
-            ' grade.
-            If student(j, 2) IsNot Nothing Then
+            ' Rows never added stay Nothing and, like an empty grade, are skipped; a grade may have
+            ' decimals.
+            If student(j, 2) <> "" Then
                 num += 1
-                sum += Integer.Parse(student(j, 2))
+                sum += Double.Parse(student(j, 2))
             End If
             j += 1
         Loop

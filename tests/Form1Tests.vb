@@ -87,7 +87,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AverageIsZeroWithNoStudentAndRoundsHalfToEven()
+    Public Sub AverageIsZeroWithNoStudentAndRoundsHalfToEvenSkippingEmptyGrades()
         Using form = Open()
             Click(form, "button3")
             Assert.Equal("0", form.Controls("lbmiyangin").Text)
@@ -95,6 +95,10 @@ Public Class Form1Tests
             Add(form, "Ali", "1001", "17")
             Click(form, "button3")
             Assert.Equal("18", form.Controls("lbmiyangin").Text)
+            Add(form, "Reza", "1003", "")
+            Add(form, "Mina", "1004", (16.5).ToString())
+            Click(form, "button3")
+            Assert.Equal("17", form.Controls("lbmiyangin").Text)
         End Using
     End Sub
 
