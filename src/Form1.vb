@@ -28,6 +28,8 @@ Public Class Form1
 
     Private Sub button2_Click(sender As System.Object, e As System.EventArgs) Handles button2.Click
         Dim num As Integer = 0
+        lbnames.Text = ""
+        lbmoadels.Text = ""
         Do While num <> 20
             ' There is no early exit, so with duplicate IDs the last match is shown.
             If student(num, 0) = tbsearch.Text Then

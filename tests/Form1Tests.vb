@@ -77,12 +77,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SearchShowsTheMatchingStudentAndLeavesLabelsForAnUnknownId()
+    Public Sub SearchShowsTheMatchingStudentAndClearsLabelsForAnUnknownId()
         Using form = Open()
             Add(form, "Ali", "1001", "17")
             Add(form, "Sara", "1002", "18")
             Assert.Equal("Sara/18", Search(form, "1002"))
-            Assert.Equal("Sara/18", Search(form, "9999"))
+            Assert.Equal("/", Search(form, "9999"))
         End Using
     End Sub
 
