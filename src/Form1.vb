@@ -6,18 +6,13 @@ Public Class Form1
     Dim i As Integer = 0
 
     Private Sub button1_Click(sender As System.Object, e As System.EventArgs) Handles button1.Click
-        Dim j As Integer = 0
         If i = 20 Then
             MessageBox.Show("the list is full")
             Return
         End If
-        student(i, j) = textBox2.Text
-        j += 1
-
-        student(i, j) = textBox1.Text
-        j += 1
-
-        student(i, j) = textBox3.Text
+        student(i, 0) = textBox2.Text
+        student(i, 1) = textBox1.Text
+        student(i, 2) = textBox3.Text
         i += 1
 
         MessageBox.Show("student added")
