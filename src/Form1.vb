@@ -38,8 +38,7 @@ Public Class Form1
     Private Sub button3_Click(sender As System.Object, e As System.EventArgs) Handles button3.Click
         Dim avg As Integer
         Dim sum As Double = 0
-        Dim num As Integer
-        num = 0
+        Dim num As Integer = 0
         Dim j As Integer = 0
         Do While j <> 20
             ' Rows never added stay Nothing and, like an empty grade, are skipped; a grade may have
